@@ -1,0 +1,4 @@
+Partial Class error_maxuserscsvimport
+    Inherits System.Web.UI.Page
+
+End Class
